@@ -44,10 +44,9 @@ err_:   MsgBox("Errore Button1_Click:" & Err.Description)
 
     Private Sub ButtonSpace_Click(sender As Object, e As EventArgs) Handles ButtonSpace.Click
         On Error GoTo err_
-        ' The digits are cleared first, so if no word is selected they are gone before the error
-        ' is reported.
-        m_NumericString = ""
         TextBox1.Text &= ListWords.SelectedItem.ToString & " "
+        ' The digits are cleared once the word is written, so if no word is selected they stay.
+        m_NumericString = ""
         UpdateWordCount(ListWords.SelectedItem.ToString)
         ListWords.Items.Clear()
         flStringRefresh()
@@ -135,7 +134,7 @@ err_:   MsgBox("Errore UpdateWordCount:" & Err.Description)
         Exit Sub
     End Sub
 
-    Private Sub ButtonSpeak_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonSpeak_Click(sender As Object, e As EventArgs) Handles ButtonSpeak.Click
         On Error GoTo err_
         Dim objSpeech As New SpeechSynthesizer
         objSpeech.SelectVoiceByHints(VoiceGender.Male, VoiceAge.Senior)
