@@ -23,25 +23,25 @@ Namespace Global.System.Data.OleDb
         Public Sub Close()
             Sqlite.Close()
         End Sub
-
-        ''' <summary>
-        ''' Jet compares text without regard to case, and takes a table name before the column after Set.
-        ''' </summary>
-        Friend Shared Function JetToSqlite(ByVal sql As String) As String
-            sql = Regex.Replace(sql, "'(?:[^']|'')*'", "$0 COLLATE NOCASE")
-            Return Regex.Replace(sql, "\bSet\s+\w+\.", "Set ", RegexOptions.IgnoreCase)
-        End Function
     End Class
 
     Public Class OleDbCommand
         Friend ReadOnly Sqlite As SqliteCommand
 
         Public Sub New(ByVal sql As String, ByVal connection As OleDbConnection)
-            Sqlite = New SqliteCommand(OleDbConnection.JetToSqlite(sql), connection.Sqlite)
+            Sqlite = New SqliteCommand(JetToSqlite(sql), connection.Sqlite)
             Parameters = New OleDbParameterCollection(Sqlite)
         End Sub
 
         Public ReadOnly Property Parameters As OleDbParameterCollection
+
+        ''' <summary>
+        ''' Jet compares text without regard to case, and takes a table name before the column after Set.
+        ''' </summary>
+        Private Shared Function JetToSqlite(ByVal sql As String) As String
+            sql = Regex.Replace(sql, "'(?:[^']|'')*'", "$0 COLLATE NOCASE")
+            Return Regex.Replace(sql, "\bSet\s+\w+\.", "Set ", RegexOptions.IgnoreCase)
+        End Function
 
         Public Function ExecuteScalarAsync() As Task(Of Object)
             Return Sqlite.ExecuteScalarAsync()
