@@ -111,6 +111,7 @@ err_:   MsgBox("Errore findWord:" & Err.Description)
         UpdateWordCount(ListWords.SelectedItem.ToString)
         ' Unlike ButtonSpace, this leaves the suggestion list filled.
         m_NumericString = ""
+        flStringRefresh()
         Exit Sub
 err_:   MsgBox("Errore ListWords_Click:" & Err.Description)
         Exit Sub
@@ -127,18 +128,20 @@ err_:   MsgBox("Errore ListWords_Click:" & Err.Description)
         Dim CMD As New OleDbCommand(sql, m_conn)
         ' OLE DB binds the ? placeholders by position, so the parameter name is not used.
         CMD.Parameters.AddWithValue("@VocDeVoc", Word)
-        CMD.ExecuteScalarAsync()
+        CMD.ExecuteNonQuery()
         m_conn.Close()
         Exit Sub
-err_:   MsgBox("Errore UpdateWordCount:" & Err.Description)
+err_:   m_conn.Close()
+        MsgBox("Errore UpdateWordCount:" & Err.Description)
         Exit Sub
     End Sub
 
     Private Sub ButtonSpeak_Click(sender As Object, e As EventArgs) Handles ButtonSpeak.Click
         On Error GoTo err_
-        Dim objSpeech As New SpeechSynthesizer
-        objSpeech.SelectVoiceByHints(VoiceGender.Male, VoiceAge.Senior)
-        objSpeech.Speak(TextBox1.Text)
+        Using objSpeech As New SpeechSynthesizer
+            objSpeech.SelectVoiceByHints(VoiceGender.Male, VoiceAge.Senior)
+            objSpeech.Speak(TextBox1.Text)
+        End Using
         Exit Sub
 err_:   MsgBox("Errore ButtonSpeak_Click:" & Err.Description)
         Exit Sub
@@ -155,11 +158,12 @@ err_:   MsgBox("Errore ButtonSpeak_Click:" & Err.Description)
             m_conn.Open()
             Dim CMD As New OleDbCommand(sql, m_conn)
             CMD.Parameters.AddWithValue("@vocdevoc", NewWord)
-            CMD.ExecuteScalarAsync()
+            CMD.ExecuteNonQuery()
             m_conn.Close()
         End If
         Exit Sub
-err_:   MsgBox("Errore TastoAddWord_Click:" & Err.Description)
+err_:   m_conn.Close()
+        MsgBox("Errore TastoAddWord_Click:" & Err.Description)
         Exit Sub
     End Sub
 

@@ -43,8 +43,8 @@ Namespace Global.System.Data.OleDb
             Return Regex.Replace(sql, "\bSet\s+\w+\.", "Set ", RegexOptions.IgnoreCase)
         End Function
 
-        Public Function ExecuteScalarAsync() As Task(Of Object)
-            Return Sqlite.ExecuteScalarAsync()
+        Public Function ExecuteNonQuery() As Integer
+            Return Sqlite.ExecuteNonQuery()
         End Function
     End Class
 

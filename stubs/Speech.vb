@@ -11,6 +11,8 @@ Namespace Global.System.Speech.Synthesis
     End Enum
 
     Public Class SpeechSynthesizer
+        Implements IDisposable
+
         ' espeak-ng's Italian voice; its variants m1 to m7 are male.
         Private m_Voice As String = "it"
 
@@ -28,6 +30,10 @@ Namespace Global.System.Speech.Synthesis
                 espeak.StandardInput.Close()
                 espeak.WaitForExit()
             End Using
+        End Sub
+
+        ' espeak-ng has exited by the time Speak returns, so nothing is held.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 

@@ -110,6 +110,7 @@ Public Class Form1Tests
         m_Form.ListWords.SelectedItem = "barca"
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m_Form.ListWords, {EventArgs.Empty})
         Assert.Equal("barca ", m_Form.TextBox1.Text)
+        Assert.Equal("T9 NET ", m_Form.Text)
         Assert.Equal(1, Uses("barca"))
         Assert.Equal(2, Listed().Length)
         Press("22722")
@@ -117,12 +118,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Add_StoresANewWordThatItsDigitsThenList()
+    Public Sub Add_StoresANewWordThatItsDigitsThenList_AndReportsAWordAlreadyThere()
         m_Answer = "gatto"
         m_Form.TastoAddWord.PerformClick()
         Press("42886")
         Assert.Equal({"gatto"}, Listed())
         Assert.Equal(0, Uses("gatto"))
+
+        m_Answer = "Casa"
+        m_Form.TastoAddWord.PerformClick()
+        Assert.Equal(3, m_DialogsAnswered)
+        m_Answer = "topo"
+        m_Form.TastoAddWord.PerformClick()
+        Assert.Equal(4, m_DialogsAnswered)
     End Sub
 
     <Fact>
