@@ -88,7 +88,7 @@ err_:   MsgBox("Errore ButtonBack_Click:" & Err.Description)
                         If j = Len(xchar) Then SQL_CONTROLO &= ") "
                     Next
                 Next
-                Dim sql As String = "Select * From WORDS where " & SQL_CONTROLO & " And VocNuChr >= " & CInt(xLenNumString) & " And VocNuChr <= " & CInt(xLenNumString) + 1 & " order by   vocNuChr , VocNuRip desc  "
+                Dim sql As String = "Select * From WORDS where " & SQL_CONTROLO & " And VocNuChr >= " & xLenNumString & " And VocNuChr <= " & xLenNumString + 1 & " order by   vocNuChr , VocNuRip desc  "
                 Dim da As New OleDbDataAdapter(sql, m_conn)
                 Dim dt As New DataTable()
                 da.Fill(dt)
